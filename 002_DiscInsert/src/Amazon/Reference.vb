@@ -1778,4 +1778,173 @@ Namespace Amazon
         End Property
     End Class
     
+    ' Types that the classes above name and whose members no code reads.
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Address
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class BrowseNode
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class BrowseNodeLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartAddRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartClearRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartCreateRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartGetRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartItem
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CartModifyRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CollectionsCollection
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CustomerContentLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class CustomerContentSearchRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class DecimalWithUnits
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Help
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class HelpRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Image
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class ItemAttributes
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class ItemLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class ItemSearchRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class ListLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class ListSearchRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class MerchantItemAttributesCreator
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class MerchantItemAttributesItemDimensions
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class MerchantItemAttributesLanguage
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class MerchantItemAttributesPackageDimensions
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class MerchantItemAttributesVendorRebate
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class NonNegativeIntegerWithUnits
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class OfferSummary
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Offers
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Price
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class PromotionBenefit
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class PromotionEligibilityRequirement
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class PromotionItemApplicability
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Seller
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class SellerListingLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class SellerListingSearchRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class SellerLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class SimilarityLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class StringWithUnits
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class TagLookupRequest
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class Tagging
+    End Class
+    
+    <System.SerializableAttribute(), System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://webservices.amazon.com/AWSECommerceService/2007-10-29")>  _
+    Public Class TransactionLookupRequest
+    End Class
+    
 End Namespace

@@ -8,6 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
+Namespace Amazon
 
 ''' <summary>
 ''' Serializable lets the runtime formatters copy this object. Every field type it holds, such
@@ -3319,3 +3320,5 @@ Public Class MerchantItemAttributes
         End Set
     End Property
 End Class
+
+End Namespace
