@@ -343,7 +343,7 @@ Public Class MainForm
         parameters("Operation") = "ItemSearch"
         parameters("ResponseGroup") = "Medium"
         parameters("SearchIndex") = "DVD"
-        parameters("Title") = helper.PercentEncodeRfc3986("thisis atestas dfasjkd;l kajsdfl; kajs;ldfk;lfsa")
+        parameters("Title") = helper.PercentEncodeRfc3986(DVDTitle)
 
         'Figure out the rest of the query string
         Dim queryString As String = helper.Sign(parameters)

@@ -1,7 +1,9 @@
+Imports System.Configuration
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
 Imports System.Threading
+Imports AmazonECS
 
 ''' <summary>
 ''' Runs MainForm as the program does: a disc in the stand-in drive, the user's settings from
@@ -16,17 +18,28 @@ Friend Class Desk
     Public OnDialog As Action(Of Form)
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Public Form As MainForm
+    Private ProductService As EcsServer
     Private Seen As Form
     Private WithEvents Watcher As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Environment.SetEnvironmentVariable("DISCINSERT_DISC", Path.Combine(Folder, "disc.txt"))
-        My.Settings.Reset()
+        ' The user's settings from their defaults, as on the program's first start.
+        File.Delete(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath)
+        My.Settings.Reload()
         My.Settings.DefaultDiscDrive = "E"
         ' No request leaves this machine: a closed local port unless a test names another proxy.
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:9")
         Watcher.Start()
+    End Sub
+
+    ''' <summary>Starts the stand-in of the product web service and makes it the proxy.</summary>
+    Public Sub StartProductService()
+        ProductService = New EcsServer(0)
+        Dim Serving As New Thread(AddressOf ProductService.Serve) With {.IsBackground = True}
+        Serving.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & ProductService.Port)
     End Sub
 
     Public Sub InsertDisc(ByVal ParamArray Lines() As String)
@@ -104,6 +117,7 @@ Friend Class Desk
             Form.Close()
             Form.Dispose()
         End If
+        If ProductService IsNot Nothing Then ProductService.Dispose()
         Environment.SetEnvironmentVariable("DISCINSERT_DISC", Nothing)
         Directory.Delete(Folder, True)
     End Sub

@@ -39,6 +39,29 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData("NightOfTheLivingDead", "sample/secret+Key0123456789", "http://ecs.amazonaws.com/images/NightOfTheLivingDead.png")>
+    <InlineData("HisGirlFriday", "sample/secret+Key0123456789", Nothing)>
+    <InlineData("NightOfTheLivingDead", "not the secret key", Nothing)>
+    Public Sub BoxArtIsSearchedByTheDiscsOwnTitle(ByVal Disc As String, ByVal SecretKey As String, ByVal Picture As String)
+        Using Desk As New Desk()
+            Desk.StartProductService()
+            Desk.InsertSampleDisc(Disc)
+            My.Settings.AmazonAccessKey = "DISCINSERTSAMPLEKEY"
+            My.Settings.AmazonSecretKey = SecretKey
+            Dim Form As MainForm = Desk.Open(Function(F) F.BoxArt.Visible OrElse F.BoxArtLabel.Text <> "Searching For Box Art...")
+
+            If Picture Is Nothing Then
+                Assert.Equal("Could Not Find Box Art For This DVD", Form.BoxArtLabel.Text)
+                Assert.False(Form.BoxArt.Visible)
+            Else
+                Assert.Equal(Picture, Form.BoxArt.ImageLocation)
+                ' The stand-in's picture, fetched through it: not the box's loading or error image.
+                Desk.WaitFor(Function() Form.BoxArt.Image IsNot Nothing AndAlso Form.BoxArt.Image.Size = New Drawing.Size(120, 170))
+            End If
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SettingsDialogStoresWhatIsTypedAndMainFormReadsIt()
         Using Desk As New Desk()

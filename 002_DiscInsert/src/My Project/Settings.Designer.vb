@@ -19,6 +19,15 @@ Namespace My
             End If
         End Sub
 
+        ''' <summary>
+        ''' Mono saves a setting whose value was never read as empty, so each value is read first.
+        ''' </summary>
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each Setting As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Dim Value As Object = Setting.PropertyValue
+            Next
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
                 If Not addedHandler Then
