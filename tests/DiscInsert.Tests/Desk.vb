@@ -1,4 +1,3 @@
-Imports System.Configuration
 Imports System.IO
 Imports System.Net
 Imports System.Reflection
@@ -25,9 +24,7 @@ Friend Class Desk
     Public Sub New()
         Directory.CreateDirectory(Folder)
         Environment.SetEnvironmentVariable("DISCINSERT_DISC", Path.Combine(Folder, "disc.txt"))
-        ' The user's settings from their defaults, as on the program's first start.
-        File.Delete(ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath)
-        My.Settings.Reload()
+        My.Settings.Reset()
         My.Settings.DefaultDiscDrive = "E"
         ' No request leaves this machine: a closed local port unless a test names another proxy.
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:9")

@@ -115,6 +115,56 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData(0, "Rip Successful!: Night of the Living Dead appears to have been ripped successfully!")>
+    <InlineData(3, "Ripping Problem: There appears to have been a problem while ripping Night of the Living Dead")>
+    Public Sub RipStartsTheRipperWithTheRipLocationAndReportsTheOutcome(ByVal ExitCode As Integer, ByVal Message As String)
+        Using Desk As New Desk()
+            Desk.InsertSampleDisc("NightOfTheLivingDead")
+            My.Settings.Locations = New Specialized.StringCollection()
+            My.Settings.Locations.AddRange({IO.Path.Combine(Desk.Folder, "missing"), Desk.Folder})
+            My.Settings.DVDRipperProgram = "/bin/sh"
+            My.Settings.DVDRipperParameters = Desk.Recorder("ripped.txt", "%o/%t/%d/%D", ExitCode)
+            Dim Form As MainForm = Desk.Open(Function(F) F.PlayButton.Visible)
+
+            Assert.True(Form.RipButton.Visible)
+            Assert.False(Form.NoRippingSpaceLabel.Visible)
+            Form.RipButton.PerformClick()
+            Assert.Equal("Ripping DVD", Form.RunningLabel.Text)
+            Assert.Equal(Desk.Folder & "/Night of the Living Dead/E/George A. Romero", Desk.Recorded("ripped.txt"))
+            Desk.WaitFor(Function() Desk.Messages.Count > 0)
+            Assert.Equal(Message, Desk.Messages(0))
+            Assert.True(Form.RipButton.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RipStaysHiddenWhenNoLocationHasRoomForTheDisc()
+        Using Desk As New Desk()
+            Desk.InsertDisc("Name=Huge", "FileType=Video", "Size=" & Long.MaxValue)
+            My.Settings.Locations = New Specialized.StringCollection()
+            My.Settings.Locations.Add(Desk.Folder)
+            Dim Form As MainForm = Desk.Open(Function(F) F.PlayButton.Visible)
+
+            Assert.False(Form.RipButton.Visible)
+            Assert.True(Form.NoRippingSpaceLabel.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LookupTimeoutShowsTheVolumeLabel()
+        Using Desk As New Desk()
+            Desk.InsertDisc("Name=Unknown DVD", "FileType=Video", "VolumeLabel=HOME_MOVIES")
+            My.Settings.LookupTimeout = 1
+            Dim Form As MainForm = Desk.Open(Function(F) F.PlayButton.Visible)
+
+            Assert.Equal("HOME_MOVIES", Form.DVDTitleTextBox.Text)
+            Assert.Equal("Could Not Find Any Info About This DVD.", Form.BoxArtLabel.Text)
+            Assert.False(Form.DVDInfoDirector.Visible)
+            Assert.Empty(Desk.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AutoStartCountdownClicksPlayAtZero()
         Using Desk As New Desk()
