@@ -158,6 +158,7 @@ Partial Class SettingsForm
         'LocationsTextBox
         '
         Me.LocationsTextBox.Multiline = True
+        Me.LocationsTextBox.AcceptsReturn = True
         Me.LocationsTextBox.Location = New System.Drawing.Point(11, 174)
         Me.LocationsTextBox.Name = "LocationsTextBox"
         Me.LocationsTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical

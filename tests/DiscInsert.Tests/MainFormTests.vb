@@ -80,6 +80,7 @@ Public Class MainFormTests
             Assert.Equal("His Girl Friday", Form.DVDTitleTextBox.Text)
             My.Settings.Reload()
             Assert.Equal("E", My.Settings.DefaultDiscDrive)
+            Assert.Equal("http://webservices.amazon.com/AWSECommerceService/2009-03-31", My.Settings.AmazonNamespace)
             Form.PlayButton.PerformClick()
             Assert.Equal("His Girl Friday", Desk.Recorded("played.txt"))
 

@@ -20,11 +20,11 @@ Namespace My
         End Sub
 
         ''' <summary>
-        ''' Mono saves a setting whose value was never read as empty, so each value is read first.
+        ''' Mono saves a setting that still holds its default value as empty, so each value is assigned again first.
         ''' </summary>
         Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
             For Each Setting As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
-                Dim Value As Object = Setting.PropertyValue
+                Setting.PropertyValue = Setting.PropertyValue
             Next
         End Sub
 
