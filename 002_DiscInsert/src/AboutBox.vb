@@ -13,9 +13,10 @@ Public Class AboutBox
         Try
             ' The licence file must sit beside the executable, because the path is built from the
             ' program's own directory.
-            Dim Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath + "\LICENSE.txt")
-            Dim FullText As String = Reader.ReadToEnd()
-            LicenseTextbox.Text = FullText
+            Using Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath + "\LICENSE.txt")
+                Dim FullText As String = Reader.ReadToEnd()
+                LicenseTextbox.Text = FullText
+            End Using
         Catch ex As Exception
             ' Any failure to open or read the file lands here, and the licence tab stays empty.
             MessageBox.Show("The license file could not be found. This installation of DiscInsert appears to be corrupt. Please reinstall immediately.", "Could Not Find License", MessageBoxButtons.OK, MessageBoxIcon.Error)

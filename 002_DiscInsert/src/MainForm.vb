@@ -371,20 +371,21 @@ Public Class MainForm
             'Download the URL and catch any errors
             System.Console.WriteLine(url)
             Dim request As WebRequest = WebRequest.Create(url)
-            Dim response As WebResponse = request.GetResponse()
+            Using response As WebResponse = request.GetResponse()
 
-            Dim xmlDoc As New XmlDocument()
-            ' With no resolver, the response cannot make the load fetch external DTDs or entities.
-            xmlDoc.XmlResolver = Nothing
-            xmlDoc.Load(response.GetResponseStream())
+                Dim xmlDoc As New XmlDocument()
+                ' With no resolver, the response cannot make the load fetch external DTDs or entities.
+                xmlDoc.XmlResolver = Nothing
+                xmlDoc.Load(response.GetResponseStream())
 
-            'Get the URL
-            Dim AssociateElm As XmlNode = _
-             xmlDoc.GetElementsByTagName("LargeImage", My.Settings.AmazonNamespace).Item(0).FirstChild
-            ' The first LargeImage element's first child holds the URL. If there is none, Item(0)
-            ' is Nothing, this throws, and the function returns Nothing.
-            Dim ImgURL As String = AssociateElm.InnerText
-            Return ImgURL
+                'Get the URL
+                Dim AssociateElm As XmlNode = _
+                 xmlDoc.GetElementsByTagName("LargeImage", My.Settings.AmazonNamespace).Item(0).FirstChild
+                ' The first LargeImage element's first child holds the URL. If there is none, Item(0)
+                ' is Nothing, this throws, and the function returns Nothing.
+                Dim ImgURL As String = AssociateElm.InnerText
+                Return ImgURL
+            End Using
         Catch ex As Exception
             'Otherwise, report the error
             System.Console.WriteLine("Caught Exception: " & ex.Message)
