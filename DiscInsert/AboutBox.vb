@@ -14,8 +14,7 @@ Public Class AboutBox
             ' The licence file must sit beside the executable, because the path is built from the
             ' program's own directory.
             Using Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(My.Application.Info.DirectoryPath + "\LICENSE.txt")
-                Dim FullText As String = Reader.ReadToEnd()
-                LicenseTextbox.Text = FullText
+                LicenseTextbox.Text = Reader.ReadToEnd()
             End Using
         Catch ex As Exception
             ' Any failure to open or read the file lands here, and the licence tab stays empty.

@@ -96,9 +96,9 @@ Public Class MainForm
     End Sub
 
     Private Sub LookupTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookupTimer.Tick
-        ' The timer interval is 500 ms, matching this step. LookupTimeout is in seconds, so a
+        ' Each tick takes off one timer interval (500 ms). LookupTimeout is in seconds, so a
         ' timeout of 10 gives 20 ticks before the fallback below.
-        LookupTimeRemaining = LookupTimeRemaining - 500
+        LookupTimeRemaining = LookupTimeRemaining - LookupTimer.Interval
 
         Try
             ' While the disc name is still "Unknown DVD", titleFound stays False and polling
@@ -170,7 +170,7 @@ Public Class MainForm
             loadBoxArtThread = New Thread(New ParameterizedThreadStart(AddressOf LoadBoxArt))
             ' LoadBoxArt runs off the UI thread, so every control change it makes goes through
             ' Invoke.
-            loadBoxArtThread.Start((DVDTitle))
+            loadBoxArtThread.Start(DVDTitle)
 
             'Make sure the box art and info is appearing
             Refresh()
@@ -379,12 +379,11 @@ Public Class MainForm
                 xmlDoc.Load(response.GetResponseStream())
 
                 'Get the URL
-                Dim AssociateElm As XmlNode = _
+                Dim URLNode As XmlNode = _
                  xmlDoc.GetElementsByTagName("LargeImage", My.Settings.AmazonNamespace).Item(0).FirstChild
                 ' The first LargeImage element's first child holds the URL. If there is none, Item(0)
                 ' is Nothing, this throws, and the function returns Nothing.
-                Dim ImgURL As String = AssociateElm.InnerText
-                Return ImgURL
+                Return URLNode.InnerText
             End Using
         Catch ex As Exception
             'Otherwise, report the error
